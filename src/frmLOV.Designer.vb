@@ -1,0 +1,141 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmLOV
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmLOV))
+        Me.txtSearchString = New System.Windows.Forms.TextBox()
+        Me.frmSelect = New System.Windows.Forms.Button()
+        Me.frmCancel = New System.Windows.Forms.Button()
+        Me.prDataSet = New System.Data.DataSet()
+        Me.prCommand = New System.Data.OleDb.OleDbCommand()
+        Me.prConnection = New System.Data.OleDb.OleDbConnection()
+        Me.prDataAdapter = New System.Data.OleDb.OleDbDataAdapter()
+        Me.dgSearchResult = New System.Windows.Forms.DataGrid()
+        Me.lblSearchLabel = New System.Windows.Forms.Label()
+        CType(Me.prDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgSearchResult, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'txtSearchString
+        '
+        Me.txtSearchString.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtSearchString.Location = New System.Drawing.Point(12, 29)
+        Me.txtSearchString.Name = "txtSearchString"
+        Me.txtSearchString.Size = New System.Drawing.Size(429, 20)
+        Me.txtSearchString.TabIndex = 0
+        '
+        'frmSelect
+        '
+        Me.frmSelect.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.frmSelect.Location = New System.Drawing.Point(12, 294)
+        Me.frmSelect.Name = "frmSelect"
+        Me.frmSelect.Size = New System.Drawing.Size(210, 23)
+        Me.frmSelect.TabIndex = 2
+        Me.frmSelect.Text = "&Select"
+        Me.frmSelect.UseVisualStyleBackColor = True
+        '
+        'frmCancel
+        '
+        Me.frmCancel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.frmCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.frmCancel.Location = New System.Drawing.Point(230, 294)
+        Me.frmCancel.Name = "frmCancel"
+        Me.frmCancel.Size = New System.Drawing.Size(211, 23)
+        Me.frmCancel.TabIndex = 3
+        Me.frmCancel.Text = "&Cancel"
+        Me.frmCancel.UseVisualStyleBackColor = True
+        '
+        'prDataSet
+        '
+        Me.prDataSet.DataSetName = "NewDataSet"
+        '
+        'prCommand
+        '
+        Me.prCommand.Connection = Me.prConnection
+        '
+        'prDataAdapter
+        '
+        Me.prDataAdapter.DeleteCommand = Me.prCommand
+        Me.prDataAdapter.InsertCommand = Me.prCommand
+        Me.prDataAdapter.SelectCommand = Me.prCommand
+        Me.prDataAdapter.UpdateCommand = Me.prCommand
+        '
+        'dgSearchResult
+        '
+        Me.dgSearchResult.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.dgSearchResult.DataMember = ""
+        Me.dgSearchResult.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.dgSearchResult.Location = New System.Drawing.Point(12, 56)
+        Me.dgSearchResult.Name = "dgSearchResult"
+        Me.dgSearchResult.PreferredColumnWidth = 137
+        Me.dgSearchResult.RowHeaderWidth = 15
+        Me.dgSearchResult.Size = New System.Drawing.Size(429, 232)
+        Me.dgSearchResult.TabIndex = 4
+        '
+        'lblSearchLabel
+        '
+        Me.lblSearchLabel.Location = New System.Drawing.Point(12, 9)
+        Me.lblSearchLabel.Name = "lblSearchLabel"
+        Me.lblSearchLabel.Size = New System.Drawing.Size(429, 17)
+        Me.lblSearchLabel.TabIndex = 5
+        Me.lblSearchLabel.Text = "Search Label"
+        '
+        'frmLOV
+        '
+        Me.AcceptButton = Me.frmSelect
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.frmCancel
+        Me.ClientSize = New System.Drawing.Size(453, 329)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.lblSearchLabel)
+        Me.Controls.Add(Me.dgSearchResult)
+        Me.Controls.Add(Me.frmCancel)
+        Me.Controls.Add(Me.frmSelect)
+        Me.Controls.Add(Me.txtSearchString)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmLOV"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Easy Search"
+        CType(Me.prDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgSearchResult, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents txtSearchString As System.Windows.Forms.TextBox
+    Friend WithEvents frmSelect As System.Windows.Forms.Button
+    Friend WithEvents frmCancel As System.Windows.Forms.Button
+    Friend WithEvents prDataSet As System.Data.DataSet
+    Friend WithEvents prCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents prConnection As System.Data.OleDb.OleDbConnection
+    Friend WithEvents prDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents dgSearchResult As System.Windows.Forms.DataGrid
+    Friend WithEvents lblSearchLabel As System.Windows.Forms.Label
+End Class

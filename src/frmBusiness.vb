@@ -156,16 +156,16 @@ Public Class frmBusiness
                 ' These indexes follow the column order of tb_business returned by SELECT *.
                 ' Reordering the table columns shifts every field.
                 txtSpecificationID.Text = Convert.ToString(oT.Rows(0).Item(1))
-                dateIn.Text = Convert.ToDateTime(oT.Rows(0).Item(2))
+                dateIn.Value = Convert.ToDateTime(oT.Rows(0).Item(2))
                 txtStaffID.Text = Convert.ToString(oT.Rows(0).Item(3))
-                dateAssigned.Text = Convert.ToDateTime(oT.Rows(0).Item(4))
-                dateExpectedOut.Text = Convert.ToDateTime(oT.Rows(0).Item(5))
+                dateAssigned.Value = Convert.ToDateTime(oT.Rows(0).Item(4))
+                dateExpectedOut.Value = Convert.ToDateTime(oT.Rows(0).Item(5))
                 myreassigedID = Convert.ToInt16(oT.Rows(0).Item(6))
                 txtReassigedID.Text = myreassigedID
                 If myreassigedID = 0 Then
                     txtReassigedID.Text = ""
                 End If
-                dateRecorded.Text = Convert.ToDateTime(oT.Rows(0).Item(7))
+                dateRecorded.Value = Convert.ToDateTime(oT.Rows(0).Item(7))
                 txtUserRecorder.Text = Convert.ToString(oT.Rows(0).Item(8))
                 ' The name lookups use the IDs just loaded, so this call must come after the boxes
                 ' are filled.
@@ -247,10 +247,10 @@ Public Class frmBusiness
         txtprevBusinessID.Text = ""
         ' Setting the pickers to Now gives a cleared form today's date rather than the last
         ' record's.
-        dateAssigned.Text = Now
-        dateExpectedOut.Text = Now
-        dateIn.Text = Now
-        dateRecorded.Text = Now
+        dateAssigned.Value = Now
+        dateExpectedOut.Value = Now
+        dateIn.Value = Now
+        dateRecorded.Value = Now
         txtUserRecorder.Text = ""
     End Sub
     Private Sub btnClearForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearForm.Click

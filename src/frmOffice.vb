@@ -25,7 +25,7 @@ Public Class frmOffice
                 Me.txtTelephone.Text = Convert.ToString(.Rows(0).Item(4))
                 Me.txtWebsite.Text = Convert.ToString(.Rows(0).Item(5))
                 Me.txtUserRecorder.Text = Convert.ToString(.Rows(0).Item(6))
-                Me.dateRecorded.Text = CStr(Convert.ToDateTime(.Rows(0).Item(7)))
+                Me.dateRecorded.Value = Convert.ToDateTime(.Rows(0).Item(7))
             End With
 
         Catch ex As Exception

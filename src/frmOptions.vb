@@ -156,7 +156,7 @@ Public Class frmOptions
                     ' keeps the stored value.
                     txtName.Text = Convert.ToString(rec_searched.Rows(0).Item(1))
                     txtDescription.Text = Convert.ToString(rec_searched.Rows(0).Item(2))
-                    dateRecorded.Text = Convert.ToDateTime(rec_searched.Rows(0).Item(3))
+                    dateRecorded.Value = Convert.ToDateTime(rec_searched.Rows(0).Item(3))
                     txtUserRecorder.Text = Convert.ToString(rec_searched.Rows(0).Item(4))
                 Else
                     ' ClearFields leaves txtID alone, so the message below still shows the ID that
@@ -185,12 +185,12 @@ Public Class frmOptions
     Private Sub ClearFields()
         txtName.Text = ""
         txtDescription.Text = ""
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
         txtUserRecorder.Text = ""
     End Sub
     Private Sub btnClearForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearForm.Click
         txtID.Text = "" : ClearFields()
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
     End Sub
     Private Sub btnLOV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLOV.Click
         If cmbTable.Text = "" Then

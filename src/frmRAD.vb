@@ -173,13 +173,13 @@ Public Class frmRAD
                     txtCaseHold.Text = Convert.ToString(dt.Rows(0).Item(3))
                     ' Convert.ToDateTime throws on a null column, which skips the remaining
                     ' fields, the name lookup and the log entry.
-                    dateStarted.Text = Convert.ToDateTime(dt.Rows(0).Item(4))
+                    dateStarted.Value = Convert.ToDateTime(dt.Rows(0).Item(4))
                     txtMessage.Text = Convert.ToString(dt.Rows(0).Item(5))
                     txtCustomerResponse.Text = Convert.ToString(dt.Rows(0).Item(6))
-                    dateConfirmation.Text = Convert.ToDateTime(dt.Rows(0).Item(7))
+                    dateConfirmation.Value = Convert.ToDateTime(dt.Rows(0).Item(7))
                     txtStaffID.Text = Convert.ToString(dt.Rows(0).Item(8))
-                    dateEnd.Text = Convert.ToDateTime(dt.Rows(0).Item(9))
-                    dateRecorded.Text = Convert.ToDateTime(dt.Rows(0).Item(10))
+                    dateEnd.Value = Convert.ToDateTime(dt.Rows(0).Item(9))
+                    dateRecorded.Value = Convert.ToDateTime(dt.Rows(0).Item(10))
                     txtUserRecorder.Text = Convert.ToString(dt.Rows(0).Item(11))
                     SearchForNames()
                 Else
@@ -260,11 +260,11 @@ Public Class frmRAD
         txtSpecificationID.Text = ""
         txtMessage.Text = ""
         txtCustomerResponse.Text = ""
-        ' Assigning Now to Text resets each picker to the current date and time.
-        dateStarted.Text = Now
-        dateEnd.Text = Now
-        dateConfirmation.Text = Now
-        dateRecorded.Text = Now
+        ' Assigning Now to Value resets each picker to the current date and time.
+        dateStarted.Value = Now
+        dateEnd.Value = Now
+        dateConfirmation.Value = Now
+        dateRecorded.Value = Now
         txtUserRecorder.Text = ""
     End Sub
 

@@ -237,7 +237,7 @@ Public Class frmRepairs
                 ' index 0 followed by the twelve columns in the same order as the insert list.
                 ' Adding or moving a column shifts every index.
                 txtBusinessID.Text = Convert.ToString(dtTable.Rows(0).Item(1))
-                dateRepair.Text = Convert.ToDateTime(dtTable.Rows(0).Item(2))
+                dateRepair.Value = Convert.ToDateTime(dtTable.Rows(0).Item(2))
                 txtDescription.Text = Convert.ToString(dtTable.Rows(0).Item(3))
                 ' Convert.ToString gives an empty string for DBNull, but Convert.ToInt16 and
                 ' Convert.ToDateTime throw on it, and ToInt16 also throws outside -32768 to 32767.
@@ -247,10 +247,10 @@ Public Class frmRepairs
                 txtReplacementPartID.Text = Convert.ToInt16(dtTable.Rows(0).Item(5))
                 txtQCTested.Text = Convert.ToString(dtTable.Rows(0).Item(6))
                 txtCostofRepair.Text = Convert.ToDouble(dtTable.Rows(0).Item(7))
-                dateDelivery.Text = Convert.ToDateTime(dtTable.Rows(0).Item(8))
+                dateDelivery.Value = Convert.ToDateTime(dtTable.Rows(0).Item(8))
                 txtRepairStatusID.Text = Convert.ToInt16(dtTable.Rows(0).Item(9))
                 cmbPaid.Text = Convert.ToString(dtTable.Rows(0).Item(10))
-                dateRecorded.Text = Convert.ToDateTime(dtTable.Rows(0).Item(11))
+                dateRecorded.Value = Convert.ToDateTime(dtTable.Rows(0).Item(11))
                 txtUserRecorder.Text = Convert.ToString(dtTable.Rows(0).Item(12))
 
                 ' Search also the names of fields
@@ -380,8 +380,8 @@ Public Class frmRepairs
     Private Sub ClearFields()
         ' txtRepairID is not cleared here. btnClearForm_Click clears it separately, and the
         ' not-found path in btnSearch_Click relies on it staying.
-        dateRepair.Text = Now
-        dateDelivery.Text = Now
+        dateRepair.Value = Now
+        dateDelivery.Value = Now
         txtBusinessID.Text = ""
         txtTechnicalRemarkID.Text = ""
         txtReplacementPartID.Text = ""
@@ -394,7 +394,7 @@ Public Class frmRepairs
         txtRepairStatus.Text = ""
         txtQCTested.Text = ""
         cmbPaid.Text = ""
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
         ' The user box is emptied too, although Load filled it with staffID. Create and Update
         ' take the user ID from staffID, not from this box.
         txtUserRecorder.Text = ""

@@ -169,7 +169,7 @@ Public Class frmSpecification
                     cmbPaid.Text = Convert.ToString(dttable.Rows(0).Item(12))
                     ' Convert.ToDateTime throws on a DBNull date, which sends control to the Catch
                     ' and skips the log entry.
-                    dateRecorded.Text = Convert.ToDateTime(dttable.Rows(0).Item(13))
+                    dateRecorded.Value = Convert.ToDateTime(dttable.Rows(0).Item(13))
                     txtUserRecorder.Text = Convert.ToString(dttable.Rows(0).Item(14))
 
                     If Convert.ToString(dttable.Rows(0).Item(15)) = "Yes" Then
@@ -323,7 +323,7 @@ Public Class frmSpecification
         txtCustomer.Text = ""
         txtInitialPayment.Text = ""
         cmbPaid.Text = ""
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
         txtUserRecorder.Text = ""
     End Sub
 

@@ -32,7 +32,7 @@ Public Class frmStaff
         txtDepartment.Text = ""
         txtStaffGroup.Text = ""
         txtUserRecorder.Text = ""
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
         txtStaffID.Focus()
 
     End Sub
@@ -119,7 +119,7 @@ Public Class frmStaff
                     Else
                         Me.chkLocked.Checked = False
                     End If
-                    Me.dateRecorded.Text = Convert.ToDateTime(dt.Rows(0)(6))
+                    Me.dateRecorded.Value = Convert.ToDateTime(dt.Rows(0)(6))
                     Me.txtUserRecorder.Text = Convert.ToString(dt.Rows(0)(7))
 
                 Else

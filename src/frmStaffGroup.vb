@@ -25,7 +25,7 @@ Public Class frmStaffGroup
         cmbdepartment.text = "No"
         cmblog.text = "No"
         txtUserRecorder.Text = staffID
-        dateRecorded.Text = Now
+        dateRecorded.Value = Now
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -81,7 +81,7 @@ Public Class frmStaffGroup
                 cmbstaffgroup.text = Convert.ToString(dt.Rows(0).Item(16))
                 cmbdepartment.text = Convert.ToString(dt.Rows(0).Item(17))
                 cmblog.text = Convert.ToString(dt.Rows(0).Item(18))
-                dateRecorded.text = Convert.ToDateTime(dt.Rows(0).Item(19))
+                dateRecorded.Value = Convert.ToDateTime(dt.Rows(0).Item(19))
                 txtUserRecorder.Text = Convert.ToString(dt.Rows(0).Item(20))
             Else
                 Call ClearForm()

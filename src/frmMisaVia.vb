@@ -91,7 +91,8 @@ Public Class frmMisaVia
     ''' Closing the main window ends the whole application, including open MDI children.
     ''' </summary>
     Private Sub frmMisaVia_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Application.Exit()
+        ' Application.Exit closes this form too; Mono would then call it again without end.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmMisaVia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

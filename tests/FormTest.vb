@@ -80,6 +80,16 @@ Public MustInherit Class FormTest
         Return Application.OpenForms.OfType(Of frmMisaVia)().SingleOrDefault()
     End Function
 
+    ''' <summary>Logs in as staff of a new group that holds every right but the ones named.</summary>
+    Protected Function LogInWithout(ByVal ParamArray rights As String()) As frmMisaVia
+        Execute("INSERT INTO tb_StaffGroup VALUES ('Limited', 'Limited', " & String.Join(", ", Enumerable.Repeat("'Yes'", 17)) & ", '2026-01-01', 'Admin')")
+        For Each right As String In rights
+            Execute("UPDATE tb_StaffGroup SET " & right & " = 'No' WHERE f_StaffGroupID = 'Limited'")
+        Next
+        Execute("INSERT INTO tb_Staff VALUES ('Clerk', 'Clerk', 'Clerk', 1, 'Limited', 'No', '2026-01-01', 'Admin')")
+        Return LogIn("Clerk", "Clerk")
+    End Function
+
     Protected Shared Function Query(ByVal sql As String) As DataTable
         Dim table As New DataTable
         Using connection As New SqliteConnection(Global.MisaVia.My.MySettings.Default.dpdb_con)

@@ -77,7 +77,7 @@ Public MustInherit Class FormTest
         start.txtStaffID.Text = staffID
         start.txtPass.Text = password
         start.btnLogin.PerformClick()
-        Return Application.OpenForms.OfType(Of frmMisaVia)().SingleOrDefault()
+        Return Application.OpenForms.OfType(Of frmMisaVia)().LastOrDefault()
     End Function
 
     ''' <summary>Logs in as staff of a new group that holds every right but the ones named.</summary>

@@ -266,7 +266,7 @@ Public Class frmOptions
             par_Table = "tb_RepairStatus"
             par_ID = "f_RepairStatusID"
             par_Name = "Repair Status"
-            priv_ = priv_repairs
+            priv_ = priv_repairstatus
         ElseIf cmbTable.Text = "Department" Then
             par_Table = "tb_Department"
             par_ID = "f_DepartmentID"

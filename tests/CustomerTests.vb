@@ -27,10 +27,7 @@ Public Class CustomerTests
 
         form.btnClearForm.PerformClick()
         form.txtCustomerID.Text = ""
-        OnDialog(Of frmLOV)(Sub(lov)
-                                lov.txtSearchString.Text = "Jane"
-                                lov.frmSelect.PerformClick()
-                            End Sub)
+        ChooseInLOV("Jane")
         form.btnLOV_Customer.PerformClick()
         Assert.Equal({"C001", "Jane Doe"}, {form.txtCustomerID.Text, form.txtName.Text})
 

@@ -43,6 +43,14 @@ Public MustInherit Class FormTest
         Dialogs.Enqueue(Sub(form) action(CType(form, T)))
     End Sub
 
+    ''' <summary>Answers the next frmLOV: types the search, if any, and selects the first row listed.</summary>
+    Protected Sub ChooseInLOV(Optional ByVal search As String = "")
+        OnDialog(Of frmLOV)(Sub(lov)
+                                If search <> "" Then lov.txtSearchString.Text = search
+                                lov.frmSelect.PerformClick()
+                            End Sub)
+    End Sub
+
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         ' Mono fires no timer again while its handler runs, so a new one answers what opens while
         ' this one waits inside a dialog.

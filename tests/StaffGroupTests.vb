@@ -21,10 +21,7 @@ Public Class StaffGroupTests
                                        form.cmbspecification.Text = "Yes"
                                        form.btnUpdate.PerformClick()
                                        form.cmbStaffGroupID.Text = ""
-                                       OnDialog(Of frmLOV)(Sub(lov)
-                                                               lov.txtSearchString.Text = "Techn"
-                                                               lov.frmSelect.PerformClick()
-                                                           End Sub)
+                                       ChooseInLOV("Techn")
                                        form.btnLOV_StaffGroupID.PerformClick()
                                        found = form.cmbStaffGroupID.Text & " " & form.txtDescription.Text & " " & Rights(form)
                                        form.Close()

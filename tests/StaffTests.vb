@@ -5,12 +5,6 @@ Public Class StaffTests
         Return String.Join(", ", Query("SELECT f_Name, f_DepartmentID, f_StaffGroupID, f_Locked FROM tb_Staff WHERE f_StaffID = '" & staffID & "'").Rows.Cast(Of DataRow)().SelectMany(Function(row) row.ItemArray))
     End Function
 
-    Private Sub ChooseInLOV(ByVal search As String)
-        OnDialog(Of frmLOV)(Sub(lov)
-                                lov.txtSearchString.Text = search
-                                lov.frmSelect.PerformClick()
-                            End Sub)
-    End Sub
 
     <Fact>
     Public Sub CreateLogInFindUpdateAndDeleteAStaffMember()

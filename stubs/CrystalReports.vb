@@ -57,6 +57,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Public Sub New()
             grid.Dock = System.Windows.Forms.DockStyle.Fill
             grid.ReadOnly = True
+            grid.AllowUserToAddRows = False
             Controls.Add(grid)
         End Sub
 

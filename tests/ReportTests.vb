@@ -10,7 +10,7 @@ Public Class ReportTests
     Public Sub ShowsEverySpecification()
         Execute("INSERT INTO tb_Specification (f_SpecificationID, f_SN, f_Date) VALUES ('A1520261', 'AB123', '2026-12-01'), ('B1520262', 'BC456', '2026-12-02')")
 
-        Dim rows As DataGridViewRow() = Grid(LogIn()).Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).ToArray()
+        Dim rows As DataGridViewRow() = Grid(LogIn()).Rows.Cast(Of DataGridViewRow)().ToArray()
 
         Assert.Equal({"A1520261 AB123", "B1520262 BC456"}, rows.Select(Function(row) row.Cells("f_SpecificationID").Value & " " & row.Cells("f_SN").Value))
         Assert.Empty(Messages)
@@ -18,7 +18,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub OpensEmptyWithoutAnError()
-        Assert.Equal(0, Grid(LogIn()).Rows.Cast(Of DataGridViewRow)().Count(Function(row) Not row.IsNewRow))
+        Assert.Equal(0, Grid(LogIn()).Rows.Count)
         Assert.Empty(Messages)
     End Sub
 

@@ -76,7 +76,7 @@ Public Class BusinessTests
         form.btnSearch.PerformClick()
         Assert.Equal("1 B1", form.txtReassigedID.Text & " " & form.txtprevBusinessID.Text)
 
-        Dim opened As String
+        Dim opened As String = ""
         OnDialog(Of frmRAD)(Sub(rad)
                                 opened = rad.txtBusinessID.Text & " " & rad.txtSpecificationID.Text
                                 rad.Close()

@@ -18,7 +18,7 @@ Public Class OfficeTests
     <Fact>
     Public Sub ShowsTheOfficeAndSaveWritesItBackToTheTitleToo()
         Dim main As frmMisaVia = LogIn()
-        Dim shown As String
+        Dim shown As String = ""
         OnDialog(Of frmOffice)(Sub(form)
                                    shown = String.Join(", ", form.txtOfficeName.Text, form.txtCEO.Text, form.txtEmail.Text, form.txtUserRecorder.Text, form.dateRecorded.Value.ToString("yyyy-MM-dd"))
                                    form.Close()

@@ -9,7 +9,7 @@ Public Class StaffGroupTests
     <Fact>
     Public Sub CreateSetRightsFindAndDeleteAGroupWhoseStaffGetItsRights()
         Dim main As frmMisaVia = LogIn()
-        Dim created, found As String
+        Dim created As String = "", found As String = ""
         OnDialog(Of frmStaffGroup)(Sub(form)
                                        form.cmbStaffGroupID.Text = "Techs"
                                        form.txtDescription.Text = "Technicians"

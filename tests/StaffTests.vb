@@ -10,7 +10,7 @@ Public Class StaffTests
     Public Sub CreateLogInFindUpdateAndDeleteAStaffMember()
         Execute("INSERT INTO tb_StaffGroup (f_StaffGroupID, f_Description) VALUES ('Techs', 'Technicians')")
         Dim main As frmMisaVia = LogIn()
-        Dim found, updated, chosen As String
+        Dim found As String = "", updated As String = "", chosen As String = ""
         OnDialog(Of frmStaff)(Sub(form)
                                   form.txtStaffID.Text = "T1"
                                   form.txtName.Text = "Tech One"

@@ -35,7 +35,7 @@ Public Class BusinessTests
         form.btnCreate.PerformClick()
         Dim id As String = form.txtBusinessID.Text
         Assert.Matches("^A" & Now.Day & Now.Month & Now.Year & "\d{1,2}$", id)
-        Assert.Equal(id & ", A1, T1, 0, Admin", String.Join(", ", Query("SELECT f_BusinessID, f_SpecificationID, f_StaffID, f_ReassignedID, f_UserID FROM tb_Business").Rows(0).ItemArray))
+        Assert.Equal(id & ", A1, T1, 0, Admin", Rows("SELECT f_BusinessID, f_SpecificationID, f_StaffID, f_ReassignedID, f_UserID FROM tb_Business"))
         Assert.True(Assigned(main))
 
         form.btnClearForm.PerformClick()
@@ -53,8 +53,7 @@ Public Class BusinessTests
 
         Assert.Equal({"Business ID: Please enter the specification of the item.", "Create Business: Successful!", "Update business: Successful!", _
                       "Delete: Do you delete this business?", "Delete business: Successful!"}, Messages)
-        Assert.Equal("Business creation, Business search, business update, business delete", _
-                     String.Join(", ", Query("SELECT f_Name FROM tb_Log WHERE f_Description = '" & id & "'").Rows.Cast(Of DataRow)().Select(Function(row) row(0))))
+        Assert.Equal("Business creation | Business search | business update | business delete", Rows("SELECT f_Name FROM tb_Log WHERE f_Description = '" & id & "'"))
     End Sub
 
     <Fact>
@@ -93,11 +92,7 @@ Public Class BusinessTests
         form.txtBusinessID.Text = "B1"
         form.txtSpecificationID.Text = "A1"
 
-        form.btnCreate.PerformClick()
-        form.btnUpdate.PerformClick()
-        form.btnDelete.PerformClick()
-
-        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", 3), Messages)
+        AssertRefused(form.btnCreate, form.btnUpdate, form.btnDelete)
         Assert.Equal("0", Scalar("SELECT count(*) FROM tb_Business"))
     End Sub
 

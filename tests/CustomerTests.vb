@@ -7,7 +7,7 @@ Public Class CustomerTests
     End Function
 
     Private Shared Function Customers() As String
-        Return String.Join(" | ", Query("SELECT * FROM tb_Customer").Rows.Cast(Of DataRow)().Select(Function(row) String.Join(", ", row.ItemArray.Take(3))))
+        Return Rows("SELECT f_CustomerID, f_Name, f_Address FROM tb_Customer")
     End Function
 
     <Fact>
@@ -40,8 +40,7 @@ Public Class CustomerTests
         Assert.Equal("", Customers())
 
         Assert.Equal({"Create customer: Successful!", "Update customer: Successful!", "Delete: Do you delete this customer?", "Delete customer: Successful!"}, Messages)
-        Assert.Equal("customer creation, customer search, customer search, customer update, customer deletion", _
-                     String.Join(", ", Query("SELECT f_Name FROM tb_Log WHERE f_Description = 'C001'").Rows.Cast(Of DataRow)().Select(Function(row) row(0))))
+        Assert.Equal("customer creation | customer search | customer search | customer update | customer deletion", Rows("SELECT f_Name FROM tb_Log WHERE f_Description = 'C001'"))
     End Sub
 
     <Fact>
@@ -51,11 +50,7 @@ Public Class CustomerTests
         form.txtCustomerID.Text = "C001"
         form.txtName.Text = "Changed"
 
-        form.btnCreate.PerformClick()
-        form.btnUpdate.PerformClick()
-        form.btnDelete.PerformClick()
-
-        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", 3), Messages)
+        AssertRefused(form.btnCreate, form.btnUpdate, form.btnDelete)
         Assert.Equal("C001, Jane Doe, 12 High St", Customers())
     End Sub
 

@@ -98,12 +98,25 @@ Public MustInherit Class FormTest
         Return LogIn("Clerk", "Clerk")
     End Function
 
+    ''' <summary>Clicks each button and expects each to be refused for want of the right.</summary>
+    Protected Sub AssertRefused(ByVal ParamArray buttons As Button())
+        For Each button As Button In buttons
+            button.PerformClick()
+        Next
+        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", buttons.Length), Messages)
+    End Sub
+
     Protected Shared Function Query(ByVal sql As String) As DataTable
         Dim table As New DataTable
         Using connection As New SqliteConnection(Global.MisaVia.My.MySettings.Default.dpdb_con)
             Call New SqliteDataAdapter(sql, connection).Fill(table)
         End Using
         Return table
+    End Function
+
+    ''' <summary>The query's rows, the values of a row joined by ", " and the rows by " | ".</summary>
+    Protected Shared Function Rows(ByVal sql As String) As String
+        Return String.Join(" | ", Query(sql).Rows.Cast(Of DataRow)().Select(Function(row) String.Join(", ", row.ItemArray)))
     End Function
 
     Protected Shared Function Scalar(ByVal sql As String) As String

@@ -30,7 +30,7 @@ Public Class OfficeTests
 
         Assert.Equal({"Save office: Successful!"}, Messages)
         Assert.Equal("Fix It Fast, Bo Chen, 1 Main St, desk@shop.test, 555 0100, shop.test, Admin", _
-                     String.Join(", ", Query("SELECT * FROM tb_Office").Rows(0).ItemArray.Take(7)))
+                     Rows("SELECT f_OfficeName, f_CEO, f_Address, f_Email, f_Telephone, f_Website, f_UserID FROM tb_Office"))
         Assert.Equal("Bo Chen", Scalar("SELECT f_Description FROM tb_Log WHERE f_Name = 'Office information'"))
         Assert.Equal({"Fix It Fast", "Bo Chen", "1 Main St", "desk@shop.test", "555 0100", "shop.test"}, {OfficeName, CEO, Address, Email, Telephone, Website})
         Assert.Equal("[ Fix It Fast ] - MisaVia®", main.Text)

@@ -9,7 +9,7 @@ Public Class ParameterTests
     End Function
 
     Private Shared Function Models() As String
-        Return String.Join(" | ", Query("SELECT f_ModelID, f_Name, f_Description FROM tb_Model").Rows.Cast(Of DataRow)().Select(Function(row) String.Join(", ", row.ItemArray)))
+        Return Rows("SELECT f_ModelID, f_Name, f_Description FROM tb_Model")
     End Function
 
     <Fact>
@@ -47,8 +47,7 @@ Public Class ParameterTests
         Assert.Equal("1, Nokia 3310, NOKIA", Models())
 
         Assert.Equal({"Create Model: Successful!", "Update Model: Successful!", "Delete: Do you delete this Model?", "Delete Model: Successful!"}, Messages)
-        Assert.Equal("Model creation , Model search 2, Model udpate 2, Model search 2, Model deletion 2", _
-                     String.Join(", ", Query("SELECT f_Name || ' ' || f_Description FROM tb_Log WHERE f_Name LIKE 'Model%'").Rows.Cast(Of DataRow)().Select(Function(row) row(0))))
+        Assert.Equal("Model creation,  | Model search, 2 | Model udpate, 2 | Model search, 2 | Model deletion, 2", Rows("SELECT f_Name, f_Description FROM tb_Log WHERE f_Name LIKE 'Model%'"))
     End Sub
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class ReassignDetailsTests
         form.dateEnd.Value = New Date(2026, 12, 20)
         form.btnCreate.PerformClick()
         Assert.Equal("1, B1, LOC1, hold, needs a new board, agreed, T1, Admin", _
-                     String.Join(", ", Query("SELECT f_ReassignedID, f_BusinessID, f_LOC, f_CaseHold, f_Message, f_CustomerResponse, f_StaffID, f_UserID FROM tb_ReassignedDetails").Rows(0).ItemArray))
+                     Rows("SELECT f_ReassignedID, f_BusinessID, f_LOC, f_CaseHold, f_Message, f_CustomerResponse, f_StaffID, f_UserID FROM tb_ReassignedDetails"))
 
         form.btnClearForm.PerformClick()
         ChooseInLOV("board")
@@ -52,11 +52,7 @@ Public Class ReassignDetailsTests
         form.txtBusinessID.Text = "B1"
         form.txtMessage.Text = "changed"
 
-        form.btnCreate.PerformClick()
-        form.btnUpdate.PerformClick()
-        form.btnDelete.PerformClick()
-
-        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", 3), Messages)
+        AssertRefused(form.btnCreate, form.btnUpdate, form.btnDelete)
         Assert.Equal("1 kept", Scalar("SELECT count(*) || ' ' || max(f_Message) FROM tb_ReassignedDetails"))
     End Sub
 

@@ -26,8 +26,8 @@ Public Class RepairTests
         form.txtCostofRepair.Text = "150"
         form.cmbPaid.Text = "Yes"
         form.btnCreate.PerformClick()
-        Assert.Equal("1, B1, new screen, 1, 1, Passed, 150, 1, Yes, Admin", String.Join(", ", Query("SELECT f_RepairID, f_BusinessID, f_RepairDescription, f_TechnicalRemarkID, " & _
-                     "f_ReplacementPartID, f_QCTested, f_CostofRepair, f_RepairStatusID, f_PaidYesNo, f_UserID FROM tb_Repairs").Rows(0).ItemArray))
+        Assert.Equal("1, B1, new screen, 1, 1, Passed, 150, 1, Yes, Admin", Rows("SELECT f_RepairID, f_BusinessID, f_RepairDescription, f_TechnicalRemarkID, " & _
+                     "f_ReplacementPartID, f_QCTested, f_CostofRepair, f_RepairStatusID, f_PaidYesNo, f_UserID FROM tb_Repairs"))
 
         form.btnClearForm.PerformClick()
         ChooseInLOV()
@@ -52,11 +52,7 @@ Public Class RepairTests
         form.txtRepairID.Text = "1"
         form.txtBusinessID.Text = "B1"
 
-        form.btnCreate.PerformClick()
-        form.btnUpdate.PerformClick()
-        form.btnDelete.PerformClick()
-
-        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", 3), Messages)
+        AssertRefused(form.btnCreate, form.btnUpdate, form.btnDelete)
         Assert.Equal("0", Scalar("SELECT count(*) FROM tb_Repairs"))
     End Sub
 

@@ -37,7 +37,7 @@ Public Class SpecificationTests
         Dim id As String = form.txtSpecificationID.Text
         Assert.Matches("^A" & Now.Day & Now.Month & Now.Year & "\d{1,2}$", id)
         Assert.Equal(id & ", G1, C1, 1, 1, 1, 356000000000001, AB123, 1, 1, C001, 20, Yes, Admin, No", _
-                     String.Join(", ", Query("SELECT * FROM tb_Specification").Rows(0).ItemArray.Where(Function(value, i) i <> 13)))
+                     Rows("SELECT f_SpecificationID, f_GSPN, f_CID, f_SVCTypeID, f_CPID, f_ModelID, f_IMEI, f_SN, f_FaultID, f_WtyStatusID, f_CustomerID, f_InitialPayment, f_PaidYesNo, f_UserID, f_Assigned FROM tb_Specification"))
 
         form.btnClearForm.PerformClick()
         ChooseInLOV()
@@ -55,8 +55,7 @@ Public Class SpecificationTests
 
         Assert.Equal({"Serial number: Please enter the SN of the item.", "Create Specification: Successful!", "Update specification: Successful!", _
                       "Delete: Do you delete this specification?", "Delete specification: Successful!"}, Messages)
-        Assert.Equal("Specification creation, Specification search, Specification update, Specification delete", _
-                     String.Join(", ", Query("SELECT f_Name FROM tb_Log WHERE f_Description LIKE '" & id & " %'").Rows.Cast(Of DataRow)().Select(Function(row) row(0))))
+        Assert.Equal("Specification creation | Specification search | Specification update | Specification delete", Rows("SELECT f_Name FROM tb_Log WHERE f_Description LIKE '" & id & " %'"))
     End Sub
 
     <Fact>
@@ -66,11 +65,7 @@ Public Class SpecificationTests
         form.txtSpecificationID.Text = "A1"
         form.txtSN.Text = "changed"
 
-        form.btnCreate.PerformClick()
-        form.btnUpdate.PerformClick()
-        form.btnDelete.PerformClick()
-
-        Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", 3), Messages)
+        AssertRefused(form.btnCreate, form.btnUpdate, form.btnDelete)
         Assert.Equal("A1 AB1", Scalar("SELECT f_SpecificationID || ' ' || f_SN FROM tb_Specification"))
     End Sub
 

@@ -2,7 +2,7 @@ Public Class StaffTests
     Inherits FormTest
 
     Private Shared Function Staff(ByVal staffID As String) As String
-        Return String.Join(", ", Query("SELECT f_Name, f_DepartmentID, f_StaffGroupID, f_Locked FROM tb_Staff WHERE f_StaffID = '" & staffID & "'").Rows.Cast(Of DataRow)().SelectMany(Function(row) row.ItemArray))
+        Return Rows("SELECT f_Name, f_DepartmentID, f_StaffGroupID, f_Locked FROM tb_Staff WHERE f_StaffID = '" & staffID & "'")
     End Function
 
 

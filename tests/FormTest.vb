@@ -11,8 +11,6 @@ Public MustInherit Class FormTest
 
     ' "caption: text" of each message box shown, in order.
     Protected ReadOnly Messages As New List(Of String)
-    ' The answer that the next message boxes get.
-    Protected Reply As DialogResult = DialogResult.Yes
     Private ReadOnly Dialogs As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     Private ReadOnly Ticker As New Timer With {.Interval = 20}
@@ -64,7 +62,8 @@ Public MustInherit Class FormTest
                     Try
                         If form.GetType().Name = "MessageBoxForm" Then
                             Messages.Add(form.Text & ": " & CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
-                            form.DialogResult = Reply
+                            ' Yes answers the questions before a deletion; it closes the other boxes too.
+                            form.DialogResult = DialogResult.Yes
                         Else
                             Dialogs.Dequeue()(form)
                         End If

@@ -17,6 +17,14 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub AFailedReadSaysSo()
+        Execute("DROP TABLE tb_Specification")
+
+        Assert.Equal(0, Grid(LogIn()).Rows.Count)
+        Assert.Equal("Error: ", Messages.Single().Substring(0, 7))
+    End Sub
+
+    <Fact>
     Public Sub OpensEmptyWithoutAnError()
         Assert.Equal(0, Grid(LogIn()).Rows.Count)
         Assert.Empty(Messages)

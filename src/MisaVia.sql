@@ -20,7 +20,8 @@ CREATE TABLE tb_Repairs (f_RepairID INTEGER PRIMARY KEY AUTOINCREMENT, f_Busines
 CREATE TABLE tb_Log (f_LogID INTEGER PRIMARY KEY AUTOINCREMENT, f_Name TEXT, f_Description TEXT, f_Amount REAL, f_Date TEXT, f_StaffID TEXT);
 
 -- First login: Admin / Admin (see the login help), in department 1 and a group with every right.
+-- f_Pass holds the password hashed as HashPassword (modPhone) keeps it.
 INSERT INTO tb_Department (f_Name, f_Description, f_Date, f_UserID) VALUES ('ADMINISTRATION', 'ADMINISTRATION DESCRIPTION', '2026-01-01', 'Admin');
 INSERT INTO tb_StaffGroup VALUES ('Admin', 'Administrators', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', '2026-01-01', 'Admin');
-INSERT INTO tb_Staff VALUES ('Admin', 'Administrator', 'Admin', 1, 'Admin', 'No', '2026-01-01', 'Admin');
+INSERT INTO tb_Staff VALUES ('Admin', 'Administrator', 'PBKDF2:pkKsaNQcCVXQHtpozbl2gg==:euzy84Gfw1mRAypqg5reA+LLF/Aspu9/D7UWGzQs1sM=', 1, 'Admin', 'No', '2026-01-01', 'Admin');
 INSERT INTO tb_Office VALUES ('MisaVia Phone Repairs', 'CEO', 'Address', 'office@example.com', 'Telephone', 'www.example.com', 'Admin', '2026-01-01');

@@ -10,7 +10,7 @@ Public Class frmChangePass
 
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
         Try
-            If Not staffPass = txtCurrentPassword.Text Then
+            If Not PasswordMatches(txtCurrentPassword.Text, staffPass) Then
                 prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , 'password change attempt not successful' , '0.0' , ? , ?)"
                 prDataAdapter.InsertCommand.Parameters.Clear()
                 prDataAdapter.InsertCommand.Parameters.AddWithValue("@name", staffID)
@@ -28,11 +28,13 @@ Public Class frmChangePass
                 txtNewPass1.Focus()
                 Exit Sub
             End If
+            Dim newPass As String = HashPassword(txtNewPass1.Text)
             prDataAdapter.UpdateCommand.CommandText = "UPDATE tb_Staff SET f_Pass= ? WHERE f_StaffID= ?"
             prDataAdapter.UpdateCommand.Parameters.Clear()
-            prDataAdapter.UpdateCommand.Parameters.AddWithValue("@pass", txtNewPass1.Text)
+            prDataAdapter.UpdateCommand.Parameters.AddWithValue("@pass", newPass)
             prDataAdapter.UpdateCommand.Parameters.AddWithValue("@staff", staffID)
             prConnection.Open() : prDataAdapter.UpdateCommand.ExecuteNonQuery() : prConnection.Close()
+            staffPass = newPass
             MsgBox("Successful!", MsgBoxStyle.Information, "Change password")
             prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('password change' , ? , '0.0' , ? , ?)"
             prDataAdapter.InsertCommand.Parameters.Clear()

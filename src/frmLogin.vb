@@ -51,7 +51,7 @@ Public Class frmLogin
             Exit Sub
         End If
 
-        If txtPass.Text = staffPass Then
+        If PasswordMatches(txtPass.Text, staffPass) Then
             If staffLocked = "Yes" Then
                 MsgBox("This Staff has been locked. Please see the administrator.", MsgBoxStyle.Information, "Staff - Locked")
                 Exit Sub

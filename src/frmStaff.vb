@@ -158,7 +158,7 @@ Public Class frmStaff
                 Dim initialPassword As String = NewInitialPassword()
 
                 prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Staff(f_StaffID,f_Name,f_Pass,f_DepartmentID,f_StaffGroupID,f_Locked,f_Date,f_UserID)VALUES(? , ?, ?, ?, ?, ?, ?, ?)"
-                SetParameters(prDataAdapter.InsertCommand, txtStaffID.Text, txtName.Text, initialPassword, txtDepartment.Text, txtStaffGroup.Text, _
+                SetParameters(prDataAdapter.InsertCommand, txtStaffID.Text, txtName.Text, HashPassword(initialPassword), txtDepartment.Text, txtStaffGroup.Text, _
                     staffLocked, CStr(dateRecorded.Value), staffID)
                 prConnection.Open()
                 prDataAdapter.InsertCommand.ExecuteNonQuery()

@@ -60,4 +60,29 @@ Module modPhone
     Public priv_dept As String
     Public priv_log As String
 
+    ''' <summary>
+    ''' A password is kept as "PBKDF2:salt:hash" (SHA-256, Base64), never as plain text. Each call
+    ''' without a salt makes a new random one.
+    ''' </summary>
+    Public Function HashPassword(ByVal password As String, Optional ByVal salt As String = Nothing) As String
+        If salt Is Nothing Then
+            Dim bytes(15) As Byte
+            Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+                rng.GetBytes(bytes)
+            End Using
+            salt = Convert.ToBase64String(bytes)
+        End If
+        Using kdf As New System.Security.Cryptography.Rfc2898DeriveBytes(password, Convert.FromBase64String(salt), 10000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return "PBKDF2:" & salt & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' A password stored before hashing began is still compared as it stands, until it is changed.
+    ''' </summary>
+    Public Function PasswordMatches(ByVal password As String, ByVal stored As String) As Boolean
+        If Not stored.StartsWith("PBKDF2:") Then Return password = stored
+        Return HashPassword(password, stored.Split(":"c)(1)) = stored
+    End Function
+
 End Module

@@ -13,6 +13,11 @@ Public Class LoginTests
         Assert.Equal("Yes", priv_svctype)
         Assert.Equal("Yes", priv_log)
         Assert.Equal("1", Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = 'Staff login' AND f_StaffID = 'Admin'"))
+
+        Dim stored As String = Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'")
+        Assert.NotEqual("Admin", stored)
+        LogIn("Admin", stored)
+        Assert.Equal({"Login: The password is not correct."}, Messages)
     End Sub
 
     <Theory>

@@ -43,7 +43,7 @@ Public Class StaffTests
         Assert.Equal("Tech Uno, 1, Techs, No", updated)
         Dim password As String = Messages(0).Substring(Messages(0).Length - 10)
         Assert.Equal("Create staff: Successful! The initial password is " & password, Messages(0))
-        Assert.Equal(password, Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'T1'"))
+        Assert.DoesNotContain(password, Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'T1'"))
 
         LogIn("T1", password)
         Assert.Equal(2, Application.OpenForms.OfType(Of frmMisaVia)().Count())
@@ -93,23 +93,26 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub ChangedPasswordLogsIn()
-        ChangePassword(LogIn(), "Admin", "N3w", "N3w")
+    Public Sub ChangedPasswordLogsInAndCanBeChangedAgain()
+        Dim main As frmMisaVia = LogIn()
+        ChangePassword(main, "Admin", "N3w", "N3w")
+        ChangePassword(main, "N3w", "N4w", "N4w")
 
-        Assert.Equal({"Change password: Successful!"}, Messages)
-        Assert.Equal("N3w", Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'"))
-        LogIn("Admin", "N3w")
+        Assert.Equal({"Change password: Successful!", "Change password: Successful!"}, Messages)
+        Assert.DoesNotContain("N4w", Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'"))
+        LogIn("Admin", "N4w")
         Assert.Equal(2, Application.OpenForms.OfType(Of frmMisaVia)().Count())
     End Sub
 
     <Fact>
     Public Sub AWrongCurrentPasswordOrUnequalNewOnesAreRefused()
+        Dim stored As String = Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'")
         Dim main As frmMisaVia = LogIn()
         ChangePassword(main, "wrong", "N3w", "N3w")
         ChangePassword(main, "Admin", "N3w", "N3W")
 
         Assert.Equal({"Current password: The current password is not correct.", "New Password: The new passwords do not match."}, Messages)
-        Assert.Equal("Admin", Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'"))
+        Assert.Equal(stored, Scalar("SELECT f_Pass FROM tb_Staff WHERE f_StaffID = 'Admin'"))
         Assert.Equal("1", Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = 'Admin' AND f_Description = 'password change attempt not successful'"))
     End Sub
 

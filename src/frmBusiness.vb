@@ -47,10 +47,10 @@ Public Class frmBusiness
                 Exit Sub
             End If
             ' The ID is the upper-cased first character of the specification ID followed by day,
-            ' month, year and minute, with no padding. For specification "x7", day 1, month 12 and
-            ' minute 30, it is "X", then "112", then the year, then "30". Substring is reached
+            ' month, year, hour, minute and second, each padded to its width. For specification
+            ' "x7" on 1 December 2026 at 09:30:05, it is "X01122026093005". Substring is reached
             ' only after the empty check above.
-            txtBusinessID.Text = txtSpecificationID.Text.Substring(0, 1).ToUpper & Now.Day & Now.Month & Now.Year & Now.Minute
+            txtBusinessID.Text = txtSpecificationID.Text.Substring(0, 1).ToUpper & Now.ToString("ddMMyyyyHHmmss")
             prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Business(f_BusinessID,f_SpecificationID,f_DateIn,f_StaffID,f_AssignDate,f_ExpectedDateOut,f_ReassignedID,f_Date,f_UserID)VALUES(? , ?, ?, ?, ?, ?, ?, ?, ?)"
             SetParameters(prDataAdapter.InsertCommand, txtBusinessID.Text, txtSpecificationID.Text, _
                 CStr(dateIn.Value), _
@@ -74,6 +74,7 @@ Public Class frmBusiness
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -94,7 +95,7 @@ Public Class frmBusiness
                 CStr(dateRecorded.Value), _
                 modPhone.staffID, txtBusinessID.Text)
             prConnection.Open()
-            prDataAdapter.UpdateCommand.ExecuteNonQuery()
+            If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Business with ID " & txtBusinessID.Text & " does not exist.")
             prConnection.Close()
             MsgBox("Successful!", MsgBoxStyle.Information, "Update business")
             'logs
@@ -104,6 +105,7 @@ Public Class frmBusiness
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -117,21 +119,22 @@ Public Class frmBusiness
                 prDataAdapter.DeleteCommand.CommandText = "DELETE FROM tb_Business WHERE f_BusinessID=?"
                 SetParameters(prDataAdapter.DeleteCommand, txtBusinessID.Text)
                 prConnection.Open()
-                prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Business with ID " & txtBusinessID.Text & " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Delete business")
                 ' Once the business row is deleted, the specification is marked not assigned so it
                 ' can be picked again.
                 UpdateSpecificationNotAssigned()
-            End If
 
-            'logs
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('" & "business delete" & "' , ? , '" & "0.0" & "' , ? , ?)"
-            SetParameters(prDataAdapter.InsertCommand, txtBusinessID.Text, CStr(Now), modPhone.staffID)
-            prConnection.Open()
-            prDataAdapter.InsertCommand.ExecuteNonQuery()
-            prConnection.Close()
+                'logs
+                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('" & "business delete" & "' , ? , '" & "0.0" & "' , ? , ?)"
+                SetParameters(prDataAdapter.InsertCommand, txtBusinessID.Text, CStr(Now), modPhone.staffID)
+                prConnection.Open()
+                prDataAdapter.InsertCommand.ExecuteNonQuery()
+                prConnection.Close()
+            End If
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -171,7 +174,11 @@ Public Class frmBusiness
                 ' are filled.
                 SearchForNames()
             Else
+                ' ClearFields empties the ID box too, so the searched ID is put back for the message
+                ' and the log.
+                Dim myBusinessID As String = txtBusinessID.Text
                 ClearFields()
+                txtBusinessID.Text = myBusinessID
                 MsgBox("Business with ID " & txtBusinessID.Text & " does not exist.", MsgBoxStyle.Exclamation, "Search Business")
             End If
             'logs
@@ -181,6 +188,7 @@ Public Class frmBusiness
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -196,6 +204,7 @@ Public Class frmBusiness
                     txtStaff.Text = Convert.ToString(oT.Rows(0).Item(0))
                 Else
                     'not found!!!
+                    txtStaff.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Staff")
@@ -228,6 +237,7 @@ Public Class frmBusiness
                     txtCustomerID.Text = Convert.ToString(oT.Rows(0).Item(0))
                 Else
                     'not found
+                    txtCustomerID.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Business")

@@ -2,7 +2,7 @@ Public Class frmCustomer
 
     ''' <summary>
     ''' Runs one statement on the shared command; OLE DB binds the values to the "?" markers in
-    ''' order.
+    ''' order. A statement that changes no row found no customer with this ID.
     ''' </summary>
     Private Sub Execute(ByVal sql As String, ByVal ParamArray values As Object())
 
@@ -12,7 +12,7 @@ Public Class frmCustomer
             prCommand.Parameters.AddWithValue("?", value)
         Next
         prConnection.Open()
-        prCommand.ExecuteNonQuery()
+        If prCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Customer with ID " + txtCustomerID.Text + " does not exist.")
         prConnection.Close()
 
     End Sub
@@ -144,8 +144,8 @@ Public Class frmCustomer
             If MsgBox("Do you delete this customer?", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 Execute("DELETE FROM tb_Customer WHERE f_CustomerID=?", txtCustomerID.Text)
                 MsgBox("Successful!", MsgBoxStyle.Information, "Delete customer")
+                WriteLog("customer deletion")
             End If
-            WriteLog("customer deletion")
         Catch ex As Exception
             prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")

@@ -28,6 +28,7 @@ Public Class frmLOV
             prConnection.Close()
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -71,6 +72,7 @@ Public Class frmLOV
             prConnection.Close()
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub

@@ -82,6 +82,7 @@ Public Class frmLogin
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub

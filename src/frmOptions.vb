@@ -39,19 +39,6 @@ Public Class frmOptions
             prConnection.Close()
 
             MsgBox("Successful!", MsgBoxStyle.Information, "Create " & par_Name)
-            ' The log reuses InsertCommand and is only written if the insert above did not throw.
-            ' f_Amount is always '0.0' for these entries.
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , ? , '0.0' , ? , ?)"
-            prDataAdapter.InsertCommand.Parameters.Clear()
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Name", par_Name & " creation")
-            ' txtID still holds whatever was shown before the insert, because the new ID is only
-            ' read below.
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Description", txtID.Text)
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Date", CStr(Now))
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_StaffID", staffID)
-            prConnection.Open()
-            prDataAdapter.InsertCommand.ExecuteNonQuery()
-            prConnection.Close()
             ' Reset drops earlier tables so that Tables(0) is this query's result.
             prDataSet.Reset()
 
@@ -69,7 +56,20 @@ Public Class frmOptions
             Else
                 'NOTHING
             End If
+            ' The log reuses InsertCommand and is only written if the insert above did not throw.
+            ' f_Amount is always '0.0' for these entries.
+            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , ? , '0.0' , ? , ?)"
+            prDataAdapter.InsertCommand.Parameters.Clear()
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Name", par_Name & " creation")
+            ' txtID now holds the new ID read above.
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Description", txtID.Text)
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Date", CStr(Now))
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_StaffID", staffID)
+            prConnection.Open()
+            prDataAdapter.InsertCommand.ExecuteNonQuery()
+            prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -90,7 +90,7 @@ Public Class frmOptions
             ' is written.
             prDataAdapter.UpdateCommand.Parameters.AddWithValue("@ID", CLng(txtID.Text))
             prConnection.Open()
-            prDataAdapter.UpdateCommand.ExecuteNonQuery()
+            If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception(par_Name & " parameter with ID " & txtID.Text & " does not exist.")
             prConnection.Close()
             MsgBox("Successful!", MsgBoxStyle.Information, "Update " & par_Name)
             prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , ? , '0.0' , ? , ?)"
@@ -103,6 +103,7 @@ Public Class frmOptions
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -116,21 +117,21 @@ Public Class frmOptions
                 prDataAdapter.DeleteCommand.Parameters.Clear()
                 prDataAdapter.DeleteCommand.Parameters.AddWithValue("@ID", CLng(txtID.Text))
                 prConnection.Open()
-                prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception(par_Name & " parameter with ID " & txtID.Text & " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Delete " & par_Name)
+                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , ? , '0.0' , ? , ?)"
+                prDataAdapter.InsertCommand.Parameters.Clear()
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Name", par_Name & " deletion")
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Description", txtID.Text)
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Date", CStr(Now))
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_StaffID", staffID)
+                prConnection.Open()
+                prDataAdapter.InsertCommand.ExecuteNonQuery()
+                prConnection.Close()
             End If
-            ' This runs for both answers to the prompt, so a declined deletion is logged too.
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES(? , ? , '0.0' , ? , ?)"
-            prDataAdapter.InsertCommand.Parameters.Clear()
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Name", par_Name & " deletion")
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Description", txtID.Text)
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_Date", CStr(Now))
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@f_StaffID", staffID)
-            prConnection.Open()
-            prDataAdapter.InsertCommand.ExecuteNonQuery()
-            prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -176,6 +177,7 @@ Public Class frmOptions
             prConnection.Close()
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub

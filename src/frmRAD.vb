@@ -62,6 +62,7 @@ Public Class frmRAD
                 prDataAdapter.InsertCommand.ExecuteNonQuery()
                 prConnection.Close()
             Catch ex As Exception
+                prConnection.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             End Try
         End If
@@ -100,7 +101,7 @@ Public Class frmRAD
                 ' eleven SET values.
                 prDataAdapter.UpdateCommand.Parameters.AddWithValue("@ReassignedID", txtReassignedID.Text)
                 prConnection.Open()
-                prDataAdapter.UpdateCommand.ExecuteNonQuery()
+                If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Reassigned Details with ID " & txtReassignedID.Text & " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Update re-assigned details")
 
@@ -114,6 +115,7 @@ Public Class frmRAD
                 prDataAdapter.InsertCommand.ExecuteNonQuery()
                 prConnection.Close()
             Catch ex As Exception
+                prConnection.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             End Try
         End If
@@ -129,21 +131,22 @@ Public Class frmRAD
                     prDataAdapter.DeleteCommand.Parameters.Clear()
                     prDataAdapter.DeleteCommand.Parameters.AddWithValue("@ReassignedID", txtReassignedID.Text)
                     prConnection.Open()
-                    prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                    If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Reassigned Details with ID " & txtReassignedID.Text & " does not exist.")
                     prConnection.Close()
                     MsgBox("Successful!", MsgBoxStyle.Information, "Delete re-assigned details")
-                End If
 
-                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)" & _
-                                                        "VALUES('re-assigned details delete' , ? , '0.0' , ? , ?)"
-                prDataAdapter.InsertCommand.Parameters.Clear()
-                prDataAdapter.InsertCommand.Parameters.AddWithValue("@Description", txtReassignedID.Text)
-                prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(Now))
-                prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffID)
-                prConnection.Open()
-                prDataAdapter.InsertCommand.ExecuteNonQuery()
-                prConnection.Close()
+                    prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)" & _
+                                                            "VALUES('re-assigned details delete' , ? , '0.0' , ? , ?)"
+                    prDataAdapter.InsertCommand.Parameters.Clear()
+                    prDataAdapter.InsertCommand.Parameters.AddWithValue("@Description", txtReassignedID.Text)
+                    prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(Now))
+                    prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffID)
+                    prConnection.Open()
+                    prDataAdapter.InsertCommand.ExecuteNonQuery()
+                    prConnection.Close()
+                End If
             Catch ex As Exception
+                prConnection.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             End Try
         End If
@@ -202,13 +205,14 @@ Public Class frmRAD
             End If
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 
     ''' <summary>
     ''' Each lookup has its own Try, so a failed staff lookup still lets the business lookup run. A
-    ''' field is left unchanged when its lookup does not return exactly one row.
+    ''' field is emptied when its lookup does not return exactly one row.
     ''' </summary>
     Private Sub SearchForNames()
         Try
@@ -226,6 +230,8 @@ Public Class frmRAD
                 dt = prDataSet.Tables(0)
                 If dt.Rows.Count = 1 Then
                     txtStaff.Text = Convert.ToString(dt.Rows(0).Item(0))
+                Else
+                    txtStaff.Text = ""
                 End If
             Catch exCP As Exception
                 MsgBox(exCP.Message, MsgBoxStyle.Exclamation, "Error - CP")
@@ -241,6 +247,8 @@ Public Class frmRAD
                 dt = prDataSet.Tables(0)
                 If dt.Rows.Count = 1 Then
                     txtSpecificationID.Text = Convert.ToString(dt.Rows(0).Item(0))
+                Else
+                    txtSpecificationID.Text = ""
                 End If
             Catch exB As Exception
                 MsgBox(exB.Message, MsgBoxStyle.Exclamation, "Error - Business")

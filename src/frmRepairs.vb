@@ -127,7 +127,7 @@ Public Class frmRepairs
                 prDataAdapter.UpdateCommand.Parameters.AddWithValue("?", staffID & "")
                 prDataAdapter.UpdateCommand.Parameters.AddWithValue("?", Val(txtRepairID.Text))
                 prConnection.Open()
-                prDataAdapter.UpdateCommand.ExecuteNonQuery()
+                If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Repairs with ID " & txtRepairID.Text & " does not exist.")
                 prConnection.Close()
 
                 MsgBox("Successful!", MsgBoxStyle.Information, "Update Repairs")
@@ -175,7 +175,7 @@ Public Class frmRepairs
                     ' An empty Repair ID box gives Val = 0, so the delete targets ID 0.
                     prDataAdapter.DeleteCommand.Parameters.AddWithValue("?", Val(txtRepairID.Text))
                     prConnection.Open()
-                    prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                    If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Repairs with ID " & txtRepairID.Text & " does not exist.")
                     prConnection.Close()
 
                     MsgBox("Successful!", MsgBoxStyle.Information, "Delete Repairs")
@@ -267,7 +267,7 @@ Public Class frmRepairs
 
             ' log the search
             prDataAdapter.InsertCommand.Parameters.Clear()
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('Specification search' , ? , ? , ? , ?)"
+            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('Repairs search' , ? , ? , ? , ?)"
             prDataAdapter.InsertCommand.Parameters.AddWithValue("?", txtRepairID.Text)
             ' After a failed search ClearFields has emptied the cost box, so the logged amount is
             ' Val("") = 0.
@@ -307,12 +307,14 @@ Public Class frmRepairs
                 prDataAdapter.Fill(prDataSet)
                 Dim dtTable As DataTable = prDataSet.Tables(0)
 
-                ' When no row matches, the box keeps whatever text it had; it is not cleared here.
+                ' When no row matches, the box is emptied, so no earlier repair's value stays.
                 If dtTable.Rows.Count = 1 Then
 
                     ' if found, display in the box, else nothing will be displayed
                     txtSpecificationID.Text = Convert.ToString(dtTable.Rows(0).Item(0))
 
+                Else
+                    txtSpecificationID.Text = ""
                 End If
 
             Catch ex As Exception
@@ -330,6 +332,8 @@ Public Class frmRepairs
 
                 If dtTable.Rows.Count = 1 Then
                     txtTechnicalRemark.Text = Convert.ToString(dtTable.Rows(0).Item(0))
+                Else
+                    txtTechnicalRemark.Text = ""
                 End If
 
             Catch ex As Exception
@@ -347,6 +351,8 @@ Public Class frmRepairs
 
                 If dtTable.Rows.Count = 1 Then
                     txtReplacementPart.Text = Convert.ToString(dtTable.Rows(0).Item(0))
+                Else
+                    txtReplacementPart.Text = ""
                 End If
 
             Catch ex As Exception
@@ -364,6 +370,8 @@ Public Class frmRepairs
 
                 If dtTable.Rows.Count = 1 Then
                     txtRepairStatus.Text = Convert.ToString(dtTable.Rows(0).Item(0))
+                Else
+                    txtRepairStatus.Text = ""
                 End If
 
             Catch ex As Exception

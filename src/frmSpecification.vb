@@ -33,10 +33,9 @@ Public Class frmSpecification
             If txtSN.Text = "" Then MsgBox("Please enter the SN of the item.", MsgBoxStyle.Information, "Serial number") : Exit Sub
 
             ' The new ID is the first letter of the SN in upper case, then the day, month,
-            ' four-digit year and minute, with no zero padding. SN "abc" on day 5, month 3, minute
-            ' 7 gives "A53", the year, then "7". Day 1 of month 12 and day 11 of month 2 both give
-            ' "112".
-            txtSpecificationID.Text = txtSN.Text.Substring(0, 1).ToUpper & Now.Day & Now.Month & Now.Year & Now.Minute
+            ' four-digit year, hour, minute and second, each padded to its width. SN "abc" on
+            ' 5 March 2026 at 14:07:09 gives "A05032026140709".
+            txtSpecificationID.Text = txtSN.Text.Substring(0, 1).ToUpper & Now.ToString("ddMMyyyyHHmmss")
 
             ' f_Assigned is written as the literal 'No', so there are 16 columns but 15
             ' placeholders, and f_Assigned has no matching value in the list below.
@@ -58,6 +57,7 @@ Public Class frmSpecification
             prConnection.Close()
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -87,7 +87,7 @@ Public Class frmSpecification
             prDataAdapter.UpdateCommand.CommandText = "UPDATE tb_Specification SET f_GSPN=? , f_CID=? , f_SVCTypeID=? , f_CPID=? , f_ModelID=? , f_Assigned=? , f_IMEI=? , f_SN=? , f_FaultID=? , f_WtyStatusID=? , f_CustomerID=? , f_InitialPayment=? , f_PaidYesNo=? , f_Date=? , f_UserID=?  WHERE f_SpecificationID=?;"
             SetParameters(prDataAdapter.UpdateCommand, txtGSPN.Text.ToUpper, txtCID.Text, txtSVCTypeID.Text, txtCPID.Text, txtModelID.Text, myAssigned, txtIMEI.Text, txtSN.Text, txtFaultID.Text, txtWtyStatusID.Text, txtCustomerID.Text, Val(txtInitialPayment.Text), cmbPaid.Text, dateRecorded.Value, staffID, txtSpecificationID.Text)
             prConnection.Open()
-            prDataAdapter.UpdateCommand.ExecuteNonQuery()
+            If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Specification with ID " & txtSpecificationID.Text & " does not exist.")
             prConnection.Close()
             MsgBox("Successful!", MsgBoxStyle.Information, "Update specification")
 
@@ -99,6 +99,7 @@ Public Class frmSpecification
 
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -115,19 +116,18 @@ Public Class frmSpecification
                 prDataAdapter.DeleteCommand.CommandText = "DELETE FROM tb_Specification WHERE f_SpecificationID=?"
                 SetParameters(prDataAdapter.DeleteCommand, txtSpecificationID.Text)
                 prConnection.Open()
-                prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Specification with ID " & txtSpecificationID.Text & " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Delete specification")
-            End If
 
-            ' This is outside the Yes branch, so a delete log row is written even when the
-            ' deletion is declined.
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('Specification delete' , ? , ? , ? , ?)"
-            SetParameters(prDataAdapter.InsertCommand, txtSpecificationID.Text & " " & txtFaultID.Text, Val(txtInitialPayment.Text), Now, staffID)
-            prConnection.Open()
-            prDataAdapter.InsertCommand.ExecuteNonQuery()
-            prConnection.Close()
+                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('Specification delete' , ? , ? , ? , ?)"
+                SetParameters(prDataAdapter.InsertCommand, txtSpecificationID.Text & " " & txtFaultID.Text, Val(txtInitialPayment.Text), Now, staffID)
+                prConnection.Open()
+                prDataAdapter.InsertCommand.ExecuteNonQuery()
+                prConnection.Close()
+            End If
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -195,13 +195,14 @@ Public Class frmSpecification
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 
     ''' <summary>
     ''' Each lookup has its own Try, so one failing table does not stop the others. A name box is
-    ''' left unchanged unless exactly one row matches.
+    ''' emptied unless exactly one row matches.
     ''' </summary>
     Private Sub SearchForNames() 'to get the ID names from other tables
         Try
@@ -218,6 +219,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtSVCType.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtSVCType.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - SVC Type")
@@ -232,6 +235,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtCP.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtCP.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - CP")
@@ -246,6 +251,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtModel.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtModel.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Model")
@@ -260,6 +267,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtWtyStatus.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtWtyStatus.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Wty Status")
@@ -275,6 +284,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtFault.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtFault.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Fault")
@@ -290,6 +301,8 @@ Public Class frmSpecification
 
                 If dttable.Rows.Count = 1 Then
                     txtCustomer.Text = Convert.ToString(dttable.Rows(0).Item(0))
+                Else
+                    txtCustomer.Text = ""
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error - Customer")

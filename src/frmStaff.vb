@@ -200,7 +200,7 @@ Public Class frmStaff
                 prDataAdapter.UpdateCommand.CommandText = "UPDATE tb_Staff SET f_Name= ? , f_DepartmentID= ? , f_StaffGroupID=? , f_Locked=? , f_Date=? , f_UserID= ?  WHERE f_StaffID= ?"
                 SetParameters(prDataAdapter.UpdateCommand, txtName.Text, txtDepartment.Text, txtStaffGroup.Text, staffLocked, CStr(dateRecorded.Value), staffID, txtStaffID.Text)
                 prConnection.Open()
-                prDataAdapter.UpdateCommand.ExecuteNonQuery()
+                If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Staff with ID " + txtStaffID.Text + " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Update staff")
 
@@ -231,16 +231,16 @@ Public Class frmStaff
                     prDataAdapter.DeleteCommand.CommandText = "DELETE FROM tb_Staff WHERE f_StaffID=?"
                     SetParameters(prDataAdapter.DeleteCommand, txtStaffID.Text)
                     prConnection.Open()
-                    prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                    If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Staff with ID " + txtStaffID.Text + " does not exist.")
                     prConnection.Close()
                     MsgBox("Successful!", MsgBoxStyle.Information, "Delete staff")
-                End If
 
-                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('staff deletion' , ? , '0.0' , ? , ?)"
-                SetParameters(prDataAdapter.InsertCommand, txtStaffID.Text, CStr(Now), staffID)
-                prConnection.Open()
-                prDataAdapter.InsertCommand.ExecuteNonQuery()
-                prConnection.Close()
+                    prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES('staff deletion' , ? , '0.0' , ? , ?)"
+                    SetParameters(prDataAdapter.InsertCommand, txtStaffID.Text, CStr(Now), staffID)
+                    prConnection.Open()
+                    prDataAdapter.InsertCommand.ExecuteNonQuery()
+                    prConnection.Close()
+                End If
 
             Catch ex As Exception
                 prConnection.Close()

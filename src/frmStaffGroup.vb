@@ -103,6 +103,7 @@ Public Class frmStaffGroup
             prConnection.Close()
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
@@ -151,6 +152,7 @@ Public Class frmStaffGroup
             Call btnSearch_Click(sender, e)
 
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
 
@@ -214,7 +216,7 @@ Public Class frmStaffGroup
             End With
 
             prconnection.Open()
-            prDataAdapter.UpdateCommand.ExecuteNonQuery()
+            If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Staff group with ID " & cmbStaffGroupID.Text & " does not exist.")
             prConnection.Close()
             MsgBox("Successful!", MsgBoxStyle.Information, "Update staff")
 
@@ -251,22 +253,23 @@ Public Class frmStaffGroup
                 prDataAdapter.DeleteCommand.Parameters.Clear()
                 prDataAdapter.DeleteCommand.Parameters.AddWithValue("@StaffGroupID", cmbStaffGroupID.Text)
                 prConnection.Open()
-                prDataAdapter.DeleteCommand.ExecuteNonQuery()
+                If prDataAdapter.DeleteCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Staff group with ID " & cmbStaffGroupID.Text & " does not exist.")
                 prConnection.Close()
                 MsgBox("Successful!", MsgBoxStyle.Information, "Delete staff group")
+
+                prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES" & _
+                    "('staff group deleted' , ? , '0.0' , ? , ?)"
+                prDataAdapter.InsertCommand.Parameters.Clear()
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@Description", cmbStaffGroupID.Text)
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(Now))
+                prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffID)
+                prConnection.Open()
+                prDataAdapter.InsertCommand.ExecuteNonQuery()
+                prConnection.Close()
             End If
 
-            prDataAdapter.InsertCommand.CommandText = "INSERT INTO tb_Log(f_Name,f_Description,f_Amount,f_Date,f_StaffID)VALUES" & _
-                "('staff group deleted' , ? , '0.0' , ? , ?)"
-            prDataAdapter.InsertCommand.Parameters.Clear()
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@Description", cmbStaffGroupID.Text)
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(Now))
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffID)
-            prConnection.Open()
-            prDataAdapter.InsertCommand.ExecuteNonQuery()
-            prConnection.Close()
-
         Catch ex As Exception
+            prConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub

@@ -34,7 +34,7 @@ Public Class BusinessTests
         Assert.Equal("A1 C001 T1 Tech One", String.Join(" ", form.txtSpecificationID.Text, form.txtCustomerID.Text, form.txtStaffID.Text, form.txtStaff.Text))
         form.btnCreate.PerformClick()
         Dim id As String = form.txtBusinessID.Text
-        Assert.Matches("^A" & Now.Day & Now.Month & Now.Year & "\d{1,2}$", id)
+        Assert.Matches("^A" & Now.ToString("ddMMyyyy") & "\d{6}$", id)
         Assert.Equal(id & ", A1, T1, 0, Admin", Rows("SELECT f_BusinessID, f_SpecificationID, f_StaffID, f_ReassignedID, f_UserID FROM tb_Business"))
         Assert.True(Assigned(main))
 
@@ -84,6 +84,27 @@ Public Class BusinessTests
         Assert.Equal("B2 A1", opened)
 
         Assert.Equal({"Re-assignment: There is no selected business to record re-assignment details.", "Error: You cannot choose the same business.", "Update business: Successful!"}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub BusinessesCreatedInOneMinuteGetTheirOwnIDs()
+        Dim form As frmBusiness = OpenBusiness(LogIn())
+        form.txtSpecificationID.Text = "A1"
+        form.btnCreate.PerformClick()
+        Threading.Thread.Sleep(1100)
+        form.btnCreate.PerformClick()
+
+        Assert.Equal({"Create Business: Successful!", "Create Business: Successful!"}, Messages)
+        Assert.Equal("2", Scalar("SELECT count(DISTINCT f_BusinessID) FROM tb_Business"))
+    End Sub
+
+    <Fact>
+    Public Sub FailedChangesLeaveTheFormUsable()
+        Dim form As frmBusiness = OpenBusiness(LogIn())
+        form.txtBusinessID.Text = "B1"
+        form.txtSpecificationID.Text = "A1"
+
+        AssertFailuresCloseTheConnection("tb_Business", form.btnSearch, "Business search", form.btnCreate, form.btnUpdate, form.btnDelete)
     End Sub
 
     <Fact>

@@ -11,6 +11,8 @@ Public MustInherit Class FormTest
 
     ' "caption: text" of each message box shown, in order.
     Protected ReadOnly Messages As New List(Of String)
+    ' The answer every message box gets; Yes answers the questions before a deletion.
+    Protected Answer As DialogResult = DialogResult.Yes
     Private ReadOnly Dialogs As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     Private ReadOnly Ticker As New Timer With {.Interval = 20}
@@ -62,8 +64,7 @@ Public MustInherit Class FormTest
                     Try
                         If form.GetType().Name = "MessageBoxForm" Then
                             Messages.Add(form.Text & ": " & CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
-                            ' Yes answers the questions before a deletion; it closes the other boxes too.
-                            form.DialogResult = DialogResult.Yes
+                            form.DialogResult = Answer
                         Else
                             Dialogs.Dequeue()(form)
                         End If
@@ -103,6 +104,20 @@ Public MustInherit Class FormTest
             button.PerformClick()
         Next
         Assert.Equal(Enumerable.Repeat("Access denied: You do not have the right to do this task.", buttons.Length), Messages)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks each button while the table is renamed away, so that its statement fails, then
+    ''' searches with the table back: the search is logged only if the failure closed the connection.
+    ''' </summary>
+    Protected Sub AssertFailuresCloseTheConnection(ByVal table As String, ByVal search As Button, ByVal searchLog As String, ByVal ParamArray buttons As Button())
+        For Each button As Button In buttons
+            Execute("ALTER TABLE " & table & " RENAME TO tb_Away")
+            button.PerformClick()
+            Execute("ALTER TABLE tb_Away RENAME TO " & table)
+            search.PerformClick()
+        Next
+        Assert.Equal(CStr(buttons.Length), Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = '" & searchLog & "'"))
     End Sub
 
     Protected Shared Function Query(ByVal sql As String) As DataTable

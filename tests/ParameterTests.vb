@@ -47,7 +47,16 @@ Public Class ParameterTests
         Assert.Equal("1, Nokia 3310, NOKIA", Models())
 
         Assert.Equal({"Create Model: Successful!", "Update Model: Successful!", "Delete: Do you delete this Model?", "Delete Model: Successful!"}, Messages)
-        Assert.Equal("Model creation,  | Model search, 2 | Model udpate, 2 | Model search, 2 | Model deletion, 2", Rows("SELECT f_Name, f_Description FROM tb_Log WHERE f_Name LIKE 'Model%'"))
+        Assert.Equal("Model creation, 2 | Model search, 2 | Model udpate, 2 | Model search, 2 | Model deletion, 2", Rows("SELECT f_Name, f_Description FROM tb_Log WHERE f_Name LIKE 'Model%'"))
+    End Sub
+
+    <Fact>
+    Public Sub FailedChangesLeaveTheFormUsable()
+        Dim form As frmOptions = OpenParameters(LogIn(), "Model")
+        form.txtID.Text = "1"
+        form.txtName.Text = "Galaxy S9"
+
+        AssertFailuresCloseTheConnection("tb_Model", form.btnSearch, "Model search", form.btnCreate, form.btnUpdate, form.btnDelete)
     End Sub
 
     <Fact>

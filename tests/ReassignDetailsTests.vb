@@ -45,6 +45,14 @@ Public Class ReassignDetailsTests
     End Sub
 
     <Fact>
+    Public Sub FailedChangesLeaveTheFormUsable()
+        Dim form As frmRAD = OpenReassignDetails(LogIn())
+        form.txtReassignedID.Text = "1"
+
+        AssertFailuresCloseTheConnection("tb_ReassignedDetails", form.btnSearch, "Reassigned Details search", form.btnCreate, form.btnUpdate, form.btnDelete)
+    End Sub
+
+    <Fact>
     Public Sub WithoutTheReassignedRightChangesAreRefused()
         Execute("INSERT INTO tb_ReassignedDetails (f_BusinessID, f_Message) VALUES ('B1', 'kept')")
         Dim form As frmRAD = OpenReassignDetails(LogInWithout("f_reassigned"))

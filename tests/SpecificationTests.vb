@@ -35,7 +35,7 @@ Public Class SpecificationTests
             form.txtWtyStatusID.Text, form.txtWtyStatus.Text, form.txtCustomerID.Text, form.txtCustomer.Text))
         form.btnCreate.PerformClick()
         Dim id As String = form.txtSpecificationID.Text
-        Assert.Matches("^A" & Now.Day & Now.Month & Now.Year & "\d{1,2}$", id)
+        Assert.Matches("^A" & Now.ToString("ddMMyyyy") & "\d{6}$", id)
         Assert.Equal(id & ", G1, C1, 1, 1, 1, 356000000000001, AB123, 1, 1, C001, 20, Yes, Admin, No", _
                      Rows("SELECT f_SpecificationID, f_GSPN, f_CID, f_SVCTypeID, f_CPID, f_ModelID, f_IMEI, f_SN, f_FaultID, f_WtyStatusID, f_CustomerID, f_InitialPayment, f_PaidYesNo, f_UserID, f_Assigned FROM tb_Specification"))
 
@@ -56,6 +56,40 @@ Public Class SpecificationTests
         Assert.Equal({"Serial number: Please enter the SN of the item.", "Create Specification: Successful!", "Update specification: Successful!", _
                       "Delete: Do you delete this specification?", "Delete specification: Successful!"}, Messages)
         Assert.Equal("Specification creation | Specification search | Specification update | Specification delete", Rows("SELECT f_Name FROM tb_Log WHERE f_Description LIKE '" & id & " %'"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemsCreatedInOneMinuteGetTheirOwnIDs()
+        Dim form As frmSpecification = OpenSpecifications(LogIn())
+        form.txtSN.Text = "ab1"
+        form.btnCreate.PerformClick()
+        Threading.Thread.Sleep(1100)
+        form.txtSN.Text = "ab2"
+        form.btnCreate.PerformClick()
+
+        Assert.Equal({"Create Specification: Successful!", "Create Specification: Successful!"}, Messages)
+        Assert.Equal("2", Scalar("SELECT count(DISTINCT f_SpecificationID) FROM tb_Specification"))
+    End Sub
+
+    <Fact>
+    Public Sub FailedChangesLeaveTheFormUsable()
+        Dim form As frmSpecification = OpenSpecifications(LogIn())
+        form.txtSpecificationID.Text = "A1"
+        form.txtSN.Text = "ab1"
+
+        AssertFailuresCloseTheConnection("tb_Specification", form.btnSearch, "Specification search", form.btnCreate, form.btnUpdate, form.btnDelete)
+    End Sub
+
+    <Fact>
+    Public Sub ADeclinedDeletionKeepsTheItemAndLogsNothing()
+        Execute("INSERT INTO tb_Specification (f_SpecificationID, f_SN, f_Date, f_Assigned) VALUES ('A1', 'AB1', '2026-12-01', 'No')")
+        Dim form As frmSpecification = OpenSpecifications(LogIn())
+        form.txtSpecificationID.Text = "A1"
+        Answer = DialogResult.No
+        form.btnDelete.PerformClick()
+
+        Assert.Equal("1", Scalar("SELECT count(*) FROM tb_Specification"))
+        Assert.Equal("0", Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = 'Specification delete'"))
     End Sub
 
     <Fact>

@@ -55,4 +55,30 @@ Public Class StaffGroupTests
         Assert.Equal("0", Scalar("SELECT count(*) FROM tb_StaffGroup WHERE f_StaffGroupID = 'Techs'"))
     End Sub
 
+    <Fact>
+    Public Sub FailedChangesLeaveTheFormUsable()
+        Dim main As frmMisaVia = LogIn()
+        OnDialog(Of frmStaffGroup)(Sub(form)
+                                       form.cmbStaffGroupID.Text = "Admin"
+                                       AssertFailuresCloseTheConnection("tb_StaffGroup", form.btnSearch, "staff group search", form.btnCreate, form.btnDelete)
+                                       form.Close()
+                                   End Sub)
+        main.UserGroupsToolStripMenuUserGroup.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ADeclinedDeletionKeepsTheGroupAndLogsNothing()
+        Dim main As frmMisaVia = LogIn()
+        Answer = DialogResult.No
+        OnDialog(Of frmStaffGroup)(Sub(form)
+                                       form.cmbStaffGroupID.Text = "Admin"
+                                       form.btnDelete.PerformClick()
+                                       form.Close()
+                                   End Sub)
+        main.UserGroupsToolStripMenuUserGroup.PerformClick()
+
+        Assert.Equal("1", Scalar("SELECT count(*) FROM tb_StaffGroup WHERE f_StaffGroupID = 'Admin'"))
+        Assert.Equal("0", Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = 'staff group deleted'"))
+    End Sub
+
 End Class

@@ -81,6 +81,21 @@ Public Class StaffTests
         Assert.Equal("Administrator, 1, Admin, No", Staff("Admin"))
     End Sub
 
+    <Fact>
+    Public Sub ADeclinedDeletionKeepsTheStaffMemberAndLogsNothing()
+        Dim main As frmMisaVia = LogIn()
+        Answer = DialogResult.No
+        OnDialog(Of frmStaff)(Sub(form)
+                                  form.txtStaffID.Text = "Admin"
+                                  form.btnDelete.PerformClick()
+                                  form.Close()
+                              End Sub)
+        main.UsersToolStripMenuUsers.PerformClick()
+
+        Assert.Equal("Administrator, 1, Admin, No", Staff("Admin"))
+        Assert.Equal("0", Scalar("SELECT count(*) FROM tb_Log WHERE f_Name = 'staff deletion'"))
+    End Sub
+
     Private Sub ChangePassword(ByVal main As frmMisaVia, ByVal current As String, ByVal new1 As String, ByVal new2 As String)
         OnDialog(Of frmChangePass)(Sub(form)
                                        form.txtCurrentPassword.Text = current

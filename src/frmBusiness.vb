@@ -4,7 +4,7 @@ Public Class frmBusiness
         ' close the form
         Me.Close()
     End Sub
-    Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBusiness_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         prConnection.ConnectionString = My.Settings.dpdb_con
         ' The recorder box shows the current user until a search loads the stored recorder.
         txtUserRecorder.Text = modPhone.staffID

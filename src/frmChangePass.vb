@@ -4,7 +4,7 @@ Public Class frmChangePass
         Me.Close()
     End Sub
 
-    Private Sub frmStaff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmChangePass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         prConnection.ConnectionString = My.Settings.dpdb_con
     End Sub
 

@@ -122,8 +122,8 @@ Public Class frmMisaVia
     End Sub
 
     Private Sub UserGroupsToolStripMenuUserGroup_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UserGroupsToolStripMenuUserGroup.Click
-        Dim myrom As New frmStaffGroup
-        myrom.ShowDialog()
+        Dim myform As New frmStaffGroup
+        myform.ShowDialog()
     End Sub
 
     Private Sub ReportsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ReportsToolStripMenuItem.Click

@@ -10,7 +10,7 @@ Public Class frmOptions
         'CLOSE THIS FORM
         Me.Close()
     End Sub
-    Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'CONNECT TO DATABASE
         prConnection.ConnectionString = My.Settings.dpdb_con
         'GET USER ID
@@ -209,8 +209,8 @@ Public Class frmOptions
         myLOV_Key = "f_Name"
         myLOV_Search_Label = "Start entering the full name of the " & par_Name & " parameter..."
         myLOV_Title = par_Name & "  Search"
-        Dim search_label As New frmLOV
-        search_label.ShowDialog()
+        Dim frmNewLOV As New frmLOV
+        frmNewLOV.ShowDialog()
         txtID.Text = myLOV_ID
         btnSearch_Click(sender, e)
     End Sub

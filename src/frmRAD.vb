@@ -9,7 +9,7 @@ Public Class frmRAD
     ''' The connection string has to be set here, before any handler opens prConnection through the
     ''' shared command.
     ''' </summary>
-    Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRAD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the ConnectionString property of the OleDbConnection object.
         prConnection.ConnectionString = My.Settings.dpdb_con
 

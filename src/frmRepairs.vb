@@ -15,7 +15,7 @@ Public Class frmRepairs
     ''' <summary>
     ''' The connection string is set here, before any button can run a statement.
     ''' </summary>
-    Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmRepairs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' This is the connection to the database
         prConnection.ConnectionString = My.Settings.dpdb_con

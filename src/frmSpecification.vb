@@ -6,7 +6,7 @@ Public Class frmSpecification
         Me.Close()
     End Sub
 
-    Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSpecification_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         prConnection.ConnectionString = My.Settings.dpdb_con
         ' This shows the logged-in staff ID until a search replaces it with the stored recorder.
         txtUserRecorder.Text = staffID

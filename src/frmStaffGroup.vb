@@ -32,7 +32,7 @@ Public Class frmStaffGroup
         Me.Close()
     End Sub
 
-    Private Sub frmStaff_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStaffGroup_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The connection string must be set here, before any button uses prConnection.
         prConnection.ConnectionString = My.Settings.dpdb_con
         txtUserRecorder.Text = staffID

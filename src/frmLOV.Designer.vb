@@ -24,8 +24,8 @@ Partial Class frmLOV
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmLOV))
         Me.txtSearchString = New System.Windows.Forms.TextBox()
-        Me.frmSelect = New System.Windows.Forms.Button()
-        Me.frmCancel = New System.Windows.Forms.Button()
+        Me.btnSelect = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
         Me.prDataSet = New System.Data.DataSet()
         Me.prCommand = New System.Data.OleDb.OleDbCommand()
         Me.prConnection = New System.Data.OleDb.OleDbConnection()
@@ -45,28 +45,28 @@ Partial Class frmLOV
         Me.txtSearchString.Size = New System.Drawing.Size(429, 20)
         Me.txtSearchString.TabIndex = 0
         '
-        'frmSelect
+        'btnSelect
         '
-        Me.frmSelect.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnSelect.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.frmSelect.Location = New System.Drawing.Point(12, 294)
-        Me.frmSelect.Name = "frmSelect"
-        Me.frmSelect.Size = New System.Drawing.Size(210, 23)
-        Me.frmSelect.TabIndex = 2
-        Me.frmSelect.Text = "&Select"
-        Me.frmSelect.UseVisualStyleBackColor = True
+        Me.btnSelect.Location = New System.Drawing.Point(12, 294)
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(210, 23)
+        Me.btnSelect.TabIndex = 2
+        Me.btnSelect.Text = "&Select"
+        Me.btnSelect.UseVisualStyleBackColor = True
         '
-        'frmCancel
+        'btnCancel
         '
-        Me.frmCancel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnCancel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.frmCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.frmCancel.Location = New System.Drawing.Point(230, 294)
-        Me.frmCancel.Name = "frmCancel"
-        Me.frmCancel.Size = New System.Drawing.Size(211, 23)
-        Me.frmCancel.TabIndex = 3
-        Me.frmCancel.Text = "&Cancel"
-        Me.frmCancel.UseVisualStyleBackColor = True
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.Location = New System.Drawing.Point(230, 294)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(211, 23)
+        Me.btnCancel.TabIndex = 3
+        Me.btnCancel.Text = "&Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
         'prDataSet
         '
@@ -107,16 +107,16 @@ Partial Class frmLOV
         '
         'frmLOV
         '
-        Me.AcceptButton = Me.frmSelect
+        Me.AcceptButton = Me.btnSelect
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.frmCancel
+        Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(453, 329)
         Me.ControlBox = False
         Me.Controls.Add(Me.lblSearchLabel)
         Me.Controls.Add(Me.dgSearchResult)
-        Me.Controls.Add(Me.frmCancel)
-        Me.Controls.Add(Me.frmSelect)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnSelect)
         Me.Controls.Add(Me.txtSearchString)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmLOV"
@@ -130,8 +130,8 @@ Partial Class frmLOV
 
     End Sub
     Friend WithEvents txtSearchString As System.Windows.Forms.TextBox
-    Friend WithEvents frmSelect As System.Windows.Forms.Button
-    Friend WithEvents frmCancel As System.Windows.Forms.Button
+    Friend WithEvents btnSelect As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents prDataSet As System.Data.DataSet
     Friend WithEvents prCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents prConnection As System.Data.OleDb.OleDbConnection

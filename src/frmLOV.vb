@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class frmLOV
 
-    Private Sub frmCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frmCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Empty strings tell the caller nothing was chosen.
         myLOV_ID = ""
         myLOV_Name = ""
@@ -33,7 +33,7 @@ Public Class frmLOV
         End Try
     End Sub
 
-    Private Sub frmSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frmSelect.Click
+    Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Try
             Dim myCurrentRow As Integer
 

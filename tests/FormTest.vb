@@ -47,7 +47,7 @@ Public MustInherit Class FormTest
     Protected Sub ChooseInLOV(Optional ByVal search As String = "")
         OnDialog(Of frmLOV)(Sub(lov)
                                 If search <> "" Then lov.txtSearchString.Text = search
-                                lov.frmSelect.PerformClick()
+                                lov.btnSelect.PerformClick()
                             End Sub)
     End Sub
 

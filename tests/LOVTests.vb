@@ -18,7 +18,7 @@ Public Class LOVTests
                                 listed = CType(lov.dgSearchResult.DataSource, DataTable).Rows.Count
                                 lov.txtSearchString.Text = "One"
                                 narrowed = CType(lov.dgSearchResult.DataSource, DataTable).Rows.Count
-                                lov.frmSelect.PerformClick()
+                                lov.btnSelect.PerformClick()
                             End Sub)
 
         ShowLOV().ShowDialog()
@@ -33,7 +33,7 @@ Public Class LOVTests
     <Fact>
     Public Sub CancelHandsBackEmptyStrings()
         myLOV_ID = "Admin"
-        OnDialog(Of frmLOV)(Sub(lov) lov.frmCancel.PerformClick())
+        OnDialog(Of frmLOV)(Sub(lov) lov.btnCancel.PerformClick())
 
         ShowLOV().ShowDialog()
 

@@ -37,7 +37,7 @@ Public Class ParameterTests
                                 listed = CType(lov.dgSearchResult.DataSource, DataTable).Rows.Count
                                 lov.txtSearchString.Text = "GALAXY"
                                 narrowed = CType(lov.dgSearchResult.DataSource, DataTable).Rows.Count
-                                lov.frmSelect.PerformClick()
+                                lov.btnSelect.PerformClick()
                             End Sub)
         form.btnLOV.PerformClick()
         Assert.Equal({2, 1}, {listed, narrowed})

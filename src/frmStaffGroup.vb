@@ -7,23 +7,23 @@ Public Class frmStaffGroup
     ''' </summary>
     Private Sub ClearForm()
         txtDescription.Text = "Staff group description"
-        cmbsvctype.text = "No"
-        cmbcp.text = "No"
-        cmbmodel.text = "No"
-        cmbFault.text = "No"
-        cmbwtystatus.text = "No"
-        cmbcustomer.text = "No"
-        cmbstaff.text = "No"
-        cmbtechnicalremark.text = "No"
-        cmbrepairstatus.text = "No"
-        cmbreplacementpart.text = "No"
-        cmbspecification.text = "No"
-        cmbrepair.text = "No"
-        cmbbusiness.text = "No"
-        cmbreassigned.text = "No"
-        cmbstaffgroup.text = "No"
-        cmbdepartment.text = "No"
-        cmblog.text = "No"
+        cmbsvctype.Text = "No"
+        cmbcp.Text = "No"
+        cmbmodel.Text = "No"
+        cmbFault.Text = "No"
+        cmbwtystatus.Text = "No"
+        cmbcustomer.Text = "No"
+        cmbstaff.Text = "No"
+        cmbtechnicalremark.Text = "No"
+        cmbrepairstatus.Text = "No"
+        cmbreplacementpart.Text = "No"
+        cmbspecification.Text = "No"
+        cmbrepair.Text = "No"
+        cmbbusiness.Text = "No"
+        cmbreassigned.Text = "No"
+        cmbstaffgroup.Text = "No"
+        cmbdepartment.Text = "No"
+        cmblog.Text = "No"
         txtUserRecorder.Text = staffID
         dateRecorded.Value = Now
     End Sub
@@ -65,22 +65,22 @@ Public Class frmStaffGroup
             If dt.Rows.Count = 1 Then
                 txtDescription.Text = Convert.ToString(dt.Rows(0).Item(1))
                 cmbsvctype.Text = Convert.ToString(dt.Rows(0).Item(2))
-                cmbcp.text = Convert.ToString(dt.Rows(0).Item(3))
-                cmbmodel.text = Convert.ToString(dt.Rows(0).Item(4))
-                cmbFault.text = Convert.ToString(dt.Rows(0).Item(5))
-                cmbwtystatus.text = Convert.ToString(dt.Rows(0).Item(6))
-                cmbcustomer.text = Convert.ToString(dt.Rows(0).Item(7))
-                cmbstaff.text = Convert.ToString(dt.Rows(0).Item(8))
-                cmbtechnicalremark.text = Convert.ToString(dt.Rows(0).Item(9))
-                cmbrepairstatus.text = Convert.ToString(dt.Rows(0).Item(10))
-                cmbreplacementpart.text = Convert.ToString(dt.Rows(0).Item(11))
-                cmbspecification.text = Convert.ToString(dt.Rows(0).Item(12))
-                cmbrepair.text = Convert.ToString(dt.Rows(0).Item(13))
-                cmbbusiness.text = Convert.ToString(dt.Rows(0).Item(14))
-                cmbreassigned.text = Convert.ToString(dt.Rows(0).Item(15))
-                cmbstaffgroup.text = Convert.ToString(dt.Rows(0).Item(16))
-                cmbdepartment.text = Convert.ToString(dt.Rows(0).Item(17))
-                cmblog.text = Convert.ToString(dt.Rows(0).Item(18))
+                cmbcp.Text = Convert.ToString(dt.Rows(0).Item(3))
+                cmbmodel.Text = Convert.ToString(dt.Rows(0).Item(4))
+                cmbFault.Text = Convert.ToString(dt.Rows(0).Item(5))
+                cmbwtystatus.Text = Convert.ToString(dt.Rows(0).Item(6))
+                cmbcustomer.Text = Convert.ToString(dt.Rows(0).Item(7))
+                cmbstaff.Text = Convert.ToString(dt.Rows(0).Item(8))
+                cmbtechnicalremark.Text = Convert.ToString(dt.Rows(0).Item(9))
+                cmbrepairstatus.Text = Convert.ToString(dt.Rows(0).Item(10))
+                cmbreplacementpart.Text = Convert.ToString(dt.Rows(0).Item(11))
+                cmbspecification.Text = Convert.ToString(dt.Rows(0).Item(12))
+                cmbrepair.Text = Convert.ToString(dt.Rows(0).Item(13))
+                cmbbusiness.Text = Convert.ToString(dt.Rows(0).Item(14))
+                cmbreassigned.Text = Convert.ToString(dt.Rows(0).Item(15))
+                cmbstaffgroup.Text = Convert.ToString(dt.Rows(0).Item(16))
+                cmbdepartment.Text = Convert.ToString(dt.Rows(0).Item(17))
+                cmblog.Text = Convert.ToString(dt.Rows(0).Item(18))
                 dateRecorded.Value = Convert.ToDateTime(dt.Rows(0).Item(19))
                 txtUserRecorder.Text = Convert.ToString(dt.Rows(0).Item(20))
             Else
@@ -130,7 +130,7 @@ Public Class frmStaffGroup
             ' CStr formats the date with the current culture, so the stored text follows the
             ' machine's regional settings.
             prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(dateRecorded.Value))
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@UserID", staffid)
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@UserID", staffID)
             prConnection.Open()
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
@@ -142,7 +142,7 @@ Public Class frmStaffGroup
             prDataAdapter.InsertCommand.Parameters.Clear()
             prDataAdapter.InsertCommand.Parameters.AddWithValue("@Description", cmbStaffGroupID.Text)
             prDataAdapter.InsertCommand.Parameters.AddWithValue("@Date", CStr(Now))
-            prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffid)
+            prDataAdapter.InsertCommand.Parameters.AddWithValue("@StaffID", staffID)
             prConnection.Open()
             prDataAdapter.InsertCommand.ExecuteNonQuery()
             prConnection.Close()
@@ -211,11 +211,11 @@ Public Class frmStaffGroup
                 .AddWithValue("@Department", cmbdepartment.Text)
                 .AddWithValue("@Log", cmblog.Text)
                 .AddWithValue("@Date", CStr(dateRecorded.Value))
-                .AddWithValue("@UserID", staffid)
-                .AddWithValue("@StaffGroupID", cmbStaffGroupID.text)
+                .AddWithValue("@UserID", staffID)
+                .AddWithValue("@StaffGroupID", cmbStaffGroupID.Text)
             End With
 
-            prconnection.Open()
+            prConnection.Open()
             If prDataAdapter.UpdateCommand.ExecuteNonQuery() = 0 Then Throw New Exception("Staff group with ID " & cmbStaffGroupID.Text & " does not exist.")
             prConnection.Close()
             MsgBox("Successful!", MsgBoxStyle.Information, "Update staff")

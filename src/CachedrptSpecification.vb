@@ -72,10 +72,7 @@ Imports System.ComponentModel
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
 
-        Dim key As String
-        key = Nothing
-
-        Return key
+        Return Nothing
 
     End Function
 

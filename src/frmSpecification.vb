@@ -69,7 +69,6 @@ Public Class frmSpecification
         End If
 
         Dim myAssigned As String
-        myAssigned = ""
 
         ' chkAssigned is disabled on the form, so its state only comes from the last search, and
         ' Update writes that state back.

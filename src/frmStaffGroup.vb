@@ -244,11 +244,9 @@ Public Class frmStaffGroup
             Exit Sub
         End If
 
-        Dim answer As Integer
         Try
 
-            answer = MsgBox("Do you delete this staff group?", MsgBoxStyle.YesNo, "Delete")
-            If answer = vbYes Then
+            If MsgBox("Do you delete this staff group?", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 prDataAdapter.DeleteCommand.CommandText = "DELETE FROM tb_StaffGroup WHERE f_StaffGroupID=?"
                 prDataAdapter.DeleteCommand.Parameters.Clear()
                 prDataAdapter.DeleteCommand.Parameters.AddWithValue("@StaffGroupID", cmbStaffGroupID.Text)
